@@ -20,6 +20,10 @@ Partial Public Class [Global]
 
     End Sub
 
+    Private Sub InitializeComponent()
+
+    End Sub
+
 #End Region
 
     Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
